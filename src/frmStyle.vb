@@ -23,6 +23,23 @@ Public Class frmStyle
         Layer.Style.Line.Color = color
     End Sub
 
+    Public Sub setLineThickness(ByVal index As Integer, ByVal width As Integer)
+        Dim Layer As VectorLayer = Form1.mapBox1.Map.Layers(Form1.lstLayers.SelectedIndex)
+        Layer.Style.Line.Width = width
+    End Sub
+
+    Public Sub setLineType(ByVal index As Integer, ByVal dashStyle As DashStyle)
+        Dim Layer As VectorLayer = Form1.mapBox1.Map.Layers(Form1.lstLayers.SelectedIndex)
+        Layer.Style.Line.DashStyle = dashStyle
+    End Sub
+
+    'Fills the line type list with the dash styles
+    Private Sub frmStyle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each dashStyle As DashStyle In [Enum].GetValues(GetType(DashStyle))
+            ComboBox1.Items.Add(dashStyle)
+        Next
+    End Sub
+
     'Gets called when button is clicked ; it controls the colors in the boxes
     ' and sends the color to the setLineColor function 
     Private Sub bttnLineColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnLineColor.Click
@@ -34,6 +51,16 @@ Public Class frmStyle
             setLineColor(Form1.mapBox1.Map.Layers.Count - 1 - Form1.lstLayers.SelectedIndex, temp)
 
         End If
+    End Sub
+
+    'Sends the slider's value to the setLineThickness function
+    Private Sub bttnLineThickness_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnLineThickness.Click
+        setLineThickness(Form1.lstLayers.SelectedIndex, TrackBar1.Value)
+    End Sub
+
+    'Sends the chosen dash style to the setLineType function
+    Private Sub bttnLineType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnLineType.Click
+        setLineType(Form1.lstLayers.SelectedIndex, ComboBox1.SelectedItem)
     End Sub
 
     ''' <summary>
