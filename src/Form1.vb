@@ -5,11 +5,12 @@ Public Class Form1
 
     'Asks for a shapefile and adds it as a layer; a cancelled dialog adds nothing
     Private Sub bttnAddLayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnAddLayer.Click
-        Dim OpenFileDialog As New OpenFileDialog
-        OpenFileDialog.Filter = "Shapefiles (*.shp)|*.shp"
-        If OpenFileDialog.ShowDialog = DialogResult.OK Then
-            AddLayer(OpenFileDialog.FileName)
-        End If
+        Using OpenFileDialog As New OpenFileDialog
+            OpenFileDialog.Filter = "Shapefiles (*.shp)|*.shp"
+            If OpenFileDialog.ShowDialog = DialogResult.OK Then
+                AddLayer(OpenFileDialog.FileName)
+            End If
+        End Using
     End Sub
 
     ''' <summary>

@@ -10,10 +10,11 @@ Public Class frmStyle
     ''' Color, which is Color.Empty.
     ''' </summary>
     Public Function ColorChooser() As Color
-        Dim ColorDialog As New ColorDialog
-        If ColorDialog.ShowDialog = DialogResult.OK Then
-            Return ColorDialog.Color
-        End If
+        Using ColorDialog As New ColorDialog
+            If ColorDialog.ShowDialog = DialogResult.OK Then
+                Return ColorDialog.Color
+            End If
+        End Using
     End Function
 
     'generalize line color function for voids
