@@ -34,8 +34,9 @@ Public Class frmStyle
         Layer.Style.Line.DashStyle = dashStyle
     End Sub
 
-    'Fills the line type list with the dash styles
+    'Fills the line type list with the dash styles, once: Load comes again each time the dialog is shown
     Private Sub frmStyle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If ComboBox1.Items.Count > 0 Then Exit Sub
         For Each dashStyle As DashStyle In [Enum].GetValues(GetType(DashStyle))
             ComboBox1.Items.Add(dashStyle)
         Next

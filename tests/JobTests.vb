@@ -37,9 +37,8 @@ Public Class JobTests
         Assert.Equal("MultiPolygon", Layer(0).DataSource.Geometries(0).GeometryType)
     End Sub
 
-    <Fact>
-    Public Sub StyleShowsTheStyleDialogAsADialog()
-        StartWith(0)
+    'Clicks Style and closes the dialog as soon as it shows; tells whether it was shown as a dialog
+    Private Function ClickStyle() As Boolean
         Form1.Show()
         Dim modal As Boolean
         Dim closeDialog As EventHandler = Sub()
@@ -49,7 +48,13 @@ Public Class JobTests
         AddHandler Application.Idle, closeDialog
         Form1.bttnStyle.PerformClick()
         RemoveHandler Application.Idle, closeDialog
-        Assert.True(modal)
+        Return modal
+    End Function
+
+    <Fact>
+    Public Sub StyleShowsTheStyleDialogAsADialog()
+        StartWith(0)
+        Assert.True(ClickStyle())
     End Sub
 
     <Fact>
@@ -90,8 +95,9 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub LineTypeOffersTheDashStylesAndSetsTheChosenOne()
+    Public Sub LineTypeOffersTheDashStylesOnceAndSetsTheChosenOne()
         StartWith(1)
+        ClickStyle()
         frmStyle.Show()
         frmStyle.TabControl1.SelectedTab = frmStyle.TabLineStyle
         Assert.Equal([Enum].GetValues(GetType(DashStyle)).Cast(Of Object)(), frmStyle.ComboBox1.Items.Cast(Of Object)())
