@@ -100,9 +100,8 @@ Public Class frmStyle
 
     Public Sub setFillColor(ByVal index As Integer, ByVal color As Color)
         ' Each pick puts a new brush in place of the layer's Fill.
-        Dim fillColor As System.Drawing.SolidBrush = New System.Drawing.SolidBrush(color)
         Dim Layer As VectorLayer = Form1.mapBox1.Map.Layers(Form1.lstLayers.SelectedIndex)
-        Layer.Style.Fill = fillColor
+        Layer.Style.Fill = New SolidBrush(color)
     End Sub
 
     'Border color button 
